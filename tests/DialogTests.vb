@@ -6,13 +6,12 @@ Public Class DialogTests
     Public Sub HelpButtonsOpenTheirWindowsAndCloseCloses()
         Dim main = ShowMain()
         Dim opened As New List(Of Form)
-        Dim closeHelp As Func(Of Form, Boolean) =
-            Function(f)
+        Dim closeHelp As Action(Of Form) =
+            Sub(f)
                 opened.Add(f)
                 If TypeOf f Is frmLLHelp Then DirectCast(f, frmLLHelp).pbLLHClose.PerformClick()
                 If TypeOf f Is frmGLHelp Then DirectCast(f, frmGLHelp).pbLLHClose.PerformClick()
-                Return True
-            End Function
+            End Sub
         Answer(Sub() Click(main, main.tbLL, main.pbLLHelp), other:=closeHelp)
         Answer(Sub() Click(main, main.tbGL, main.pbGlHelp), other:=closeHelp)
         Assert.IsType(Of frmLLHelp)(opened(0))

@@ -10,19 +10,17 @@ Public Class PrintTests
     ''' drawn on it. The preview disposes its pages when it closes, so they are read while it is open.
     ''' </summary>
     Private Function Preview(main As Form1, tab As TabPage) As Boolean()
-        Dim pages As PreviewPageInfo() = Nothing
         Dim drawn As Boolean() = Nothing
         main.TabControl1.SelectedTab = tab
         Answer(Sub() main.miPrintPre.PerformClick(),
-               other:=Function(f)
+               other:=Sub(f)
                           Dim dialog = TryCast(f, PrintPreviewDialog)
-                          If dialog Is Nothing Then Return False
-                          pages = CType(GetType(PrintPreviewControl).GetField("page_infos", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog.PrintPreviewControl), PreviewPageInfo())
-                          If pages Is Nothing Then Return False
+                          If dialog Is Nothing Then Return
+                          Dim pages = CType(GetType(PrintPreviewControl).GetField("page_infos", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog.PrintPreviewControl), PreviewPageInfo())
+                          If pages Is Nothing Then Return
                           drawn = pages.Select(Function(p) HasDrawing(p.Image)).ToArray()
                           dialog.Close()
-                          Return True
-                      End Function)
+                      End Sub)
         Return drawn
     End Function
 

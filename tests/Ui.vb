@@ -37,10 +37,10 @@ Friend Module Ui
 
     ''' <summary>
     ''' Runs action while a timer answers each message box with the button named reply, and hands
-    ''' any other modal window to other, which returns True once it has closed it. Returns the
+    ''' any other modal window to other, which closes it once it has read it. Returns the
     ''' texts of the message boxes in order.
     ''' </summary>
-    Function Answer(action As Action, Optional reply As String = "OK", Optional other As Func(Of Form, Boolean) = Nothing) As List(Of String)
+    Function Answer(action As Action, Optional reply As String = "OK", Optional other As Action(Of Form) = Nothing) As List(Of String)
         Dim texts As New List(Of String)
         Dim busy As Boolean
         Dim timer As New Timer With {.Interval = 100}
