@@ -59,6 +59,7 @@ Partial Public Class Form1 'Liq and Gas Lohms
                 RetVal = (TempIn - 273) * 1.8 + 32
             Case Else
                 MsgBox("Error Converting temperature.  Assuming deg F.")
+                RetVal = TempIn
         End Select
 
         Return RetVal
@@ -144,7 +145,7 @@ Partial Public Class Form1 'Liq and Gas Lohms
 
         'Error check for input boxes:
 
-        If tbLLIn1.Text = "" Or tbLLIn2.Text = "" Or tbLLIn3.Text = "" Or tbLLTemp.Text = "" Then
+        If tbLLIn1.Text = "" Or tbLLIn2.Text = "" Or tbLLIn3.Text = "" Or Not IsNumeric(tbLLTemp.Text) Then
             MsgBox("Please check that all boxes are filled in correctly.")
             inputError = True
         End If
@@ -359,7 +360,6 @@ Partial Public Class Form1 'Liq and Gas Lohms
             ' DifPres and DownPres are in psi at this point; dividing by PresFac returns the
             ' answer in the selected pressure units.
             UpPres = (DifPres + DownPres) / PresFac
-            tbLLOut1.Text = myLohmRnd(UpPres)
             If isRid(myLohmRnd(UpPres)) Then
                 MsgBox("The number is very large.  Please try using different units.")
             Else
@@ -804,8 +804,8 @@ Partial Public Class Form1 'Liq and Gas Lohms
     End Function
 
     ''' <summary>
-    ''' Index 1 is deg C; any other index is taken as deg F. CType throws InvalidCastException on
-    ''' text that is not a number, and the caller checks only for empty boxes.
+    ''' Index 1 is deg C; any other index is taken as deg F. The caller refuses text that is not a
+    ''' number before this runs.
     ''' </summary>
     Public Function glTempF() As Double
 
@@ -870,7 +870,7 @@ Partial Public Class Form1 'Liq and Gas Lohms
 
         ' check for input errors 
 
-        If tbGLIn1.Text = "" Or tbGLIn2.Text = "" Or tbGLIn3.Text = "" Or tbGLTemp.Text = "" Then
+        If Not IsNumeric(tbGLIn1.Text) Or tbGLIn2.Text = "" Or Not IsNumeric(tbGLIn3.Text) Or Not IsNumeric(tbGLTemp.Text) Then
             MsgBox("Please check that all boxes are filled in correctly.")
             inputError = True
         End If
@@ -930,7 +930,7 @@ Partial Public Class Form1 'Liq and Gas Lohms
             ' try to get downstream pressure
             If UsePSIG Then
                 'Convert pressures to PSI absolute
-                DownPres = Val(tbGLIn2.Text) + 14.7
+                DownPres = Val(tbGLIn2.Text) + 14.696704
             Else
                 DownPres = Val(tbGLIn2.Text)
             End If

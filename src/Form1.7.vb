@@ -491,6 +491,7 @@ Partial Public Class Form1
 
                     AddHandler PrintDocument.PrintPage, AddressOf PrintTextLL
                     PrintDocument.Print()
+                    RemoveHandler PrintDocument.PrintPage, AddressOf PrintTextLL
                 End If
             Case Is = 1  'gas lohms
                 ' A new document is made for each print, and the handler is attached only after
@@ -505,6 +506,13 @@ Partial Public Class Form1
                 PrintDialog1.Document = prtDoc
                 If PrintDialog1.ShowDialog() = DialogResult.OK Then
                     AddHandler prtDoc.PrintPage, AddressOf PrintTextVisc
+                    prtDoc.Print()
+                End If
+
+            Case Is = 3  'hole size
+                PrintDialog1.Document = prtDoc
+                If PrintDialog1.ShowDialog() = DialogResult.OK Then
+                    AddHandler prtDoc.PrintPage, AddressOf PrintTextHoleSize
                     prtDoc.Print()
                 End If
 

@@ -26,7 +26,7 @@ Partial Public Class Form1
 
 
     ''' <summary>
-    ''' Only an empty box is rejected. Under Option Strict Off the text is converted to Double
+    ''' Empty or non-numeric text is rejected. Under Option Strict Off the rest is converted to Double
     ''' implicitly. Unit index 0 means inches, and any other index, including no selection, means
     ''' millimetres. Example: D = 0.1 in gives 0.76 / 0.01 = 76 Lohms, and 2.54 mm gives the same.
     ''' Going back, 76 Lohms gives 0.1 in or 2.54 mm.
@@ -35,7 +35,7 @@ Partial Public Class Form1
         'Calculate Lohms or hole size (diameter and area).
         Dim CalcValue As Double
         Dim abortcalc As Boolean = False
-        If hsInputBox.Text = "" Then
+        If Not IsNumeric(hsInputBox.Text) Then
             MsgBox("Please check that inputs are filled in correctly.")
             abortcalc = True
         End If
@@ -109,7 +109,7 @@ Partial Public Class Form1
         ' are read below.
         LLFluidProp(viscCalcLiqBox.SelectedIndex)
         ivisccalc = viscCalcLiqBox.SelectedIndex
-        If viscCalcTempText.Text = "" Then
+        If Not IsNumeric(viscCalcTempText.Text) Then
             MsgBox("Please enter a temperature.")
             SGTVBool = True
         End If

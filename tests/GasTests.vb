@@ -72,9 +72,10 @@ Public Class GasTests
     End Sub
 
     <Fact>
-    Public Sub RefusesEmptyBoxesTemperatureOutOfRangeAndLowUpstream()
+    Public Sub RefusesEmptyOrNonNumericBoxesTemperatureOutOfRangeAndLowUpstream()
         Dim main = ShowMain()
         Assert.Equal("Please check that all boxes are filled in correctly.", Solve(main, main.rbGLLohms, "100", "", "100").Last())
+        Assert.Equal({"Please check that all boxes are filled in correctly."}, Solve(main, main.rbGLLohms, "100", "14.7", "1o0"))
         main.tbGLTemp.Text = "401"
         Assert.Equal({"Warning! Temperature may not be greater than  400 deg F."}, Solve(main, main.rbGLLohms, "100", "14.7", "100"))
         main.cbGLTUnit.SelectedIndex = 1 ' -190 C is -310 F

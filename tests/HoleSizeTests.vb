@@ -22,9 +22,10 @@ Public Class HoleSizeTests
     End Sub
 
     <Fact>
-    Public Sub RefusesAnEmptyBoxAndAHugeAnswer()
+    Public Sub RefusesAnEmptyOrNonNumericBoxAndAHugeAnswer()
         Dim main = ShowMain()
         Assert.Equal({"Please check that inputs are filled in correctly."}, Calculate(main, main.hsLohmsRB, 0, ""))
+        Assert.Equal({"Please check that inputs are filled in correctly."}, Calculate(main, main.hsLohmsRB, 0, "x1"))
         Assert.Equal({"The answer is very large.  Please try using different units."}, Calculate(main, main.hsLohmsRB, 0, "0.00001"))
         Assert.Equal("", main.hsOutputBox.Text)
         main.Close()

@@ -108,10 +108,12 @@ Public Class LiquidTests
     End Sub
 
     <Fact>
-    Public Sub RefusesEmptyBoxesTemperatureOutOfRangeLowUpstreamAndHugeAnswers()
+    Public Sub RefusesEmptyOrNonNumericBoxesTemperatureOutOfRangeLowUpstreamAndHugeAnswers()
         Dim main = ShowMain()
         main.tbLLIn3.Text = ""
         Assert.Equal({Disclaimer, "Please check that all boxes are filled in correctly."}, Solve(main, main.rbLLLohms, "100", "0", ""))
+        main.tbLLTemp.Text = "abc"
+        Assert.Equal({"Please check that all boxes are filled in correctly."}, Solve(main, main.rbLLLohms, "100", "0", "10"))
 
         main.cbLLTU.SelectedIndex = 1 ' Water holds from 32 F: -1 C is 30.2 F, 0 C is 32 F
         main.tbLLTemp.Text = "-1"

@@ -31,9 +31,10 @@ Public Class ViscosityTests
     End Sub
 
     <Fact>
-    Public Sub RefusesAnEmptyOrOutOfRangeTemperature()
+    Public Sub RefusesAnEmptyNonNumericOrOutOfRangeTemperature()
         Dim main = ShowMain()
         Assert.Equal({"Please enter a temperature."}, Calculate(main, 0, ""))
+        Assert.Equal({"Please enter a temperature."}, Calculate(main, 0, "8o"))
         main.viscCalcTempBox.SelectedIndex = 2 ' 390 R is -70 F
         Assert.Equal({"Warning! Temperature may not be less than -65 deg F."}, Calculate(main, 0, "390"))
         main.viscCalcTempBox.SelectedIndex = 3 ' 478 K is 401 F
