@@ -20,14 +20,14 @@ Partial Class frmGLHelp
 	'Required by the Windows Form Designer
 	Private components As System.ComponentModel.IContainer
 	Friend WithEvents RichTextBox1 As System.Windows.Forms.RichTextBox
-    Friend WithEvents pbLLHClose As System.Windows.Forms.Button
+    Friend WithEvents pbGLHClose As System.Windows.Forms.Button
 	Friend WithEvents RichTextBox2 As System.Windows.Forms.RichTextBox
 	'NOTE: The following procedure is required by the Windows Form Designer
 	'It can be modified using the Windows Form Designer.
 	'Do not modify it using the code editor.
 	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Me.RichTextBox1 = New System.Windows.Forms.RichTextBox()
-        Me.pbLLHClose = New System.Windows.Forms.Button()
+        Me.pbGLHClose = New System.Windows.Forms.Button()
         Me.RichTextBox2 = New System.Windows.Forms.RichTextBox()
         Me.SuspendLayout()
         '
@@ -47,14 +47,14 @@ Partial Class frmGLHelp
             "3.  Select variable for which to solve." & Global.Microsoft.VisualBasic.ChrW(10) & "4.  Enter in numeric data." & Global.Microsoft.VisualBasic.ChrW(10) & "6.  Click Calculate." & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(10) & "Changin" & _
             "g any parameters will require the solution to be recalculated."
         '
-        'pbLLHClose
+        'pbGLHClose
         '
-        Me.pbLLHClose.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.pbLLHClose.Location = New System.Drawing.Point(96, 288)
-        Me.pbLLHClose.Name = "pbLLHClose"
-        Me.pbLLHClose.Size = New System.Drawing.Size(120, 48)
-        Me.pbLLHClose.TabIndex = 52
-        Me.pbLLHClose.Text = "Close"
+        Me.pbGLHClose.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.pbGLHClose.Location = New System.Drawing.Point(96, 288)
+        Me.pbGLHClose.Name = "pbGLHClose"
+        Me.pbGLHClose.Size = New System.Drawing.Size(120, 48)
+        Me.pbGLHClose.TabIndex = 52
+        Me.pbGLHClose.Text = "Close"
         '
         'RichTextBox2
         '
@@ -76,7 +76,7 @@ Partial Class frmGLHelp
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.ClientSize = New System.Drawing.Size(304, 350)
-        Me.Controls.Add(Me.pbLLHClose)
+        Me.Controls.Add(Me.pbGLHClose)
         Me.Controls.Add(Me.RichTextBox1)
         Me.Controls.Add(Me.RichTextBox2)
         Me.MaximizeBox = False

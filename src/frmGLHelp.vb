@@ -6,7 +6,7 @@ Public Class frmGLHelp
     ''' <summary>
     ''' Me.Close shuts only this help window when the Close button is pressed.
     ''' </summary>
-    Private Sub pbLLHClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbLLHClose.Click
+    Private Sub pbGLHClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbGLHClose.Click
         Me.Close()
 
     End Sub

@@ -10,7 +10,7 @@ Public Class DialogTests
             Sub(f)
                 opened.Add(f)
                 If TypeOf f Is frmLLHelp Then DirectCast(f, frmLLHelp).pbLLHClose.PerformClick()
-                If TypeOf f Is frmGLHelp Then DirectCast(f, frmGLHelp).pbLLHClose.PerformClick()
+                If TypeOf f Is frmGLHelp Then DirectCast(f, frmGLHelp).pbGLHClose.PerformClick()
             End Sub
         Answer(Sub() Click(main, main.tbLL, main.pbLLHelp), other:=closeHelp)
         Answer(Sub() Click(main, main.tbGL, main.pbGlHelp), other:=closeHelp)
