@@ -248,7 +248,7 @@ Partial Public Class Form1 'Liq and Gas Lohms
                 Lohms = ((10000 * VFac) / Flow) * (Sqrt(DifPres * SGV))
             End If
 
-            If isRid(myLohmRnd(Lohms)) Then
+            If isVeryLarge(myLohmRnd(Lohms)) Then
                 MsgBox("The answer is very large.  Please try using different units.")
             Else
                 tbLLOut1.Text = myLohmRnd(Lohms) 'Output the answer
@@ -284,7 +284,7 @@ Partial Public Class Form1 'Liq and Gas Lohms
                 Flow = ((10000 * VFac) / Lohms) * (Sqrt(DifPres * SGV)) / FlowFac
             End If
 
-            If isRid(myLohmRnd(Flow)) Then
+            If isVeryLarge(myLohmRnd(Flow)) Then
                 MsgBox("The number is very large.  Please try using different units.")
             Else
                 tbLLOut1.Text = myLohmRnd(Flow)
@@ -360,7 +360,7 @@ Partial Public Class Form1 'Liq and Gas Lohms
             ' DifPres and DownPres are in psi at this point; dividing by PresFac returns the
             ' answer in the selected pressure units.
             UpPres = (DifPres + DownPres) / PresFac
-            If isRid(myLohmRnd(UpPres)) Then
+            If isVeryLarge(myLohmRnd(UpPres)) Then
                 MsgBox("The number is very large.  Please try using different units.")
             Else
                 tbLLOut1.Text = myLohmRnd(UpPres)
@@ -957,7 +957,7 @@ Partial Public Class Form1 'Liq and Gas Lohms
         End If
 
         ' output the value
-        If isRid(myLohmRnd(GasLohms)) Then
+        If isVeryLarge(myLohmRnd(GasLohms)) Then
             MsgBox("The answer is very large.  Please try using different units.")
         Else
             tbGLOut1.Text = myLohmRnd(GasLohms)

@@ -65,8 +65,8 @@ Partial Public Class Form1
             End If
 
         End If
-        ' The result is shown only when isRid of the rounded value is False.
-        If isRid(myLohmRnd(CalcValue)) = True Then
+        ' The result is shown only when isVeryLarge of the rounded value is False.
+        If isVeryLarge(myLohmRnd(CalcValue)) = True Then
             MsgBox("The answer is very large.  Please try using different units.")
         Else
             hsOutputBox.Text = (myLohmRnd(CalcValue))

@@ -618,7 +618,7 @@ Partial Public Class Form1
     End Function
 
     'returns True when the value is above 100,000,000
-    Private Function isRid(ByVal incStr As String) As Boolean
+    Private Function isVeryLarge(ByVal incStr As String) As Boolean
         ' Val reads only the leading numeric part of the text. Blank or non-numeric input gives 0
         ' and so returns False; exactly 100,000,000 also returns False.
         Dim hv As Double
