@@ -374,14 +374,12 @@ Partial Public Class Form1 'Liq and Gas Lohms
     End Sub
     Public Function LLVFactCalc(ByVal DifPres As Double, ByVal Visc As Double) As Double
         'Determine in which pressure/viscosity box the parameters lie =====================
-        Dim DiffPres As Double
         ' Indexed from 1. Rows 1 to 9 are curves at the band edges 0.1, 1, 6, 25, 100, 400, 1000,
         ' 3000 and 10000 psid. Columns 1 to 6 are fifth-order polynomial coefficients in
         ' ViscLogLog. Row 0 and column 0 are not used.
         Dim VfacCheck(9, 6) As Double 'Vfacter array
         Dim i, a As Integer
-        Dim e As Double = CDbl(2.718282)
-        Dim ViscLogLog, LogLoghigh, Loglowigh, DifPresLogout, VFac As Double
+        Dim ViscLogLog, LogLogLow, LogLogHigh, DifPresLogout, VFac As Double
         Dim DPhigh, DPlow As Double
 
         'Fill in the Vfactor array with the curve coefficients from the Vfactor chart.
@@ -448,45 +446,44 @@ Partial Public Class Form1 'Liq and Gas Lohms
         VfacCheck(9, 6) = 0
 
         'Determine the pressure box within the table
-        DiffPres = DifPres
         ' Each band sets a, DPlow and DPhigh. Below 0.1, a stays 0 and the function returns 0,
         ' which callers test as a failure. Above 10000, a also stays 0 but VFac is 1. The final
         ' Else is reached only for NaN.
-        If DiffPres < 0.1 Then
+        If DifPres < 0.1 Then
             MsgBox("Warning!  Pressure difference cannot be below 0.1 psid to calculate V-Factor.")
-        ElseIf DiffPres < 1 Then
+        ElseIf DifPres < 1 Then
             DPhigh = 1
             DPlow = 0.1
             a = 1
-        ElseIf DiffPres < 6 Then
+        ElseIf DifPres < 6 Then
             DPhigh = 6
             DPlow = 1
             a = 2
-        ElseIf DiffPres < 25 Then
+        ElseIf DifPres < 25 Then
             DPhigh = 25
             DPlow = 6
             a = 3
-        ElseIf DiffPres < 100 Then
+        ElseIf DifPres < 100 Then
             DPhigh = 100
             DPlow = 25
             a = 4
-        ElseIf DiffPres < 400 Then
+        ElseIf DifPres < 400 Then
             DPhigh = 400
             DPlow = 100
             a = 5
-        ElseIf DiffPres < 1000 Then
+        ElseIf DifPres < 1000 Then
             DPhigh = 1000
             DPlow = 400
             a = 6
-        ElseIf DiffPres < 3000 Then
+        ElseIf DifPres < 3000 Then
             DPhigh = 3000
             DPlow = 1000
             a = 7
-        ElseIf DiffPres <= 10000 Then
+        ElseIf DifPres <= 10000 Then
             DPhigh = 10000
             DPlow = 3000
             a = 8
-        ElseIf DiffPres > 10000 Then
+        ElseIf DifPres > 10000 Then
             VFac = 1
         Else
             MsgBox("Error Calculating V-Factor!")
@@ -498,17 +495,17 @@ Partial Public Class Form1 'Liq and Gas Lohms
             ' This is 3.35 times log10 of the viscosity; for 100 it gives 6.7. Log(1) is zero, so
             ' viscosity is taken relative to 1.
             ViscLogLog = (3.35 / Log(10)) * (Log(Visc) - Log(1))
-            LogLoghigh = VfacCheck(a, 1) + VfacCheck(a, 2) * ViscLogLog + VfacCheck(a, 3) * (ViscLogLog ^ 2) + VfacCheck(a, 4) * (ViscLogLog ^ 3) + VfacCheck(a, 5) * (ViscLogLog ^ 4) + VfacCheck(a, 6) * (ViscLogLog ^ 5)
-            Loglowigh = VfacCheck(i, 1) + VfacCheck(i, 2) * ViscLogLog + VfacCheck(i, 3) * (ViscLogLog ^ 2) + VfacCheck(i, 4) * (ViscLogLog ^ 3) + VfacCheck(i, 5) * (ViscLogLog ^ 4) + VfacCheck(i, 6) * (ViscLogLog ^ 5)
+            LogLogLow = VfacCheck(a, 1) + VfacCheck(a, 2) * ViscLogLog + VfacCheck(a, 3) * (ViscLogLog ^ 2) + VfacCheck(a, 4) * (ViscLogLog ^ 3) + VfacCheck(a, 5) * (ViscLogLog ^ 4) + VfacCheck(a, 6) * (ViscLogLog ^ 5)
+            LogLogHigh = VfacCheck(i, 1) + VfacCheck(i, 2) * ViscLogLog + VfacCheck(i, 3) * (ViscLogLog ^ 2) + VfacCheck(i, 4) * (ViscLogLog ^ 3) + VfacCheck(i, 5) * (ViscLogLog ^ 4) + VfacCheck(i, 6) * (ViscLogLog ^ 5)
             ' A negative curve value cannot be logged, so VFac stays 0 here.
-            If LogLoghigh < 0 Or Loglowigh < 0 Then
+            If LogLogLow < 0 Or LogLogHigh < 0 Then
                 MsgBox("Pressure drop is too low for stated viscosity.")
             Else
                 ' Interpolates geometrically between the DPlow curve (row a) and the DPhigh curve
-                ' (row a+1) on a log pressure scale: at DifPres = DPlow the result is LogLoghigh,
-                ' at DPhigh it is Loglowigh. The next step turns that chart value into 0.01 *
+                ' (row a+1) on a log pressure scale: at DifPres = DPlow the result is LogLogLow,
+                ' at DPhigh it is LogLogHigh. The next step turns that chart value into 0.01 *
                 ' 10^(value / 3.34), so a chart value of 6.68 gives a V-factor of 1.
-                DifPresLogout = Exp(Log(LogLoghigh) + (Log(DifPres / DPlow) / Log(DPhigh / DPlow)) * Log(Loglowigh / LogLoghigh))
+                DifPresLogout = Exp(Log(LogLogLow) + (Log(DifPres / DPlow) / Log(DPhigh / DPlow)) * Log(LogLogHigh / LogLogLow))
 
                 'Calculate the V-Factor 
                 VFac = Exp((DifPresLogout / 3.34) * Log(10) + Log(0.01))
