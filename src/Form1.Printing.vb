@@ -15,22 +15,22 @@ Partial Public Class Form1
         Dim textY As Integer, textX As Integer
         Dim textOut As String
         Dim i As Integer, lidx As Integer
-        Dim tC As Double
+        Dim SG As Double
         ' Celsius entries are whole-degree roundings of their Fahrenheit partners. For example,
         ' -65 F is -53.9 C and is shown as -54.
-        Dim LLTempVac() As Double = {-65, -45, -25, -5, 15, 35, 55, 75, 95, 115, 135, 155, 175, 195, 215, 235, 255, 275, 295, 315, 335, 355, 375, 400}
+        Dim LLTempF() As Double = {-65, -45, -25, -5, 15, 35, 55, 75, 95, 115, 135, 155, 175, 195, 215, 235, 255, 275, 295, 315, 335, 355, 375, 400}
         Dim LLTempC() As Double = {-54, -43, -32, -21, -9, 2, 13, 24, 35, 46, 57, 68, 79, 91, 102, 113, 124, 135, 146, 157, 168, 179, 191, 204}
-        Dim METempVac() As Double = {32, 40, 60, 80, 100, 120, 140, 160, 180, 200, 212}
+        Dim METempF() As Double = {32, 40, 60, 80, 100, 120, 140, 160, 180, 200, 212}
         Dim METempC() As Double = {0, 4, 16, 27, 38, 49, 60, 71, 82, 93, 100}
         ' Used only for list index 13, where the specific gravity column reads this table instead
-        ' of calling LLSGCalc. It must stay the same length as METempVac.
+        ' of calling LLSGCalc. It must stay the same length as METempF.
         Dim METempCSG() As Double = {1, 1, 0.999, 0.996, 0.993, 0.989, 0.983, 0.977, 0.97, 0.963, 0.958}
-        Dim HVTempVac() As Double = {-80, -60, -40, -20, 0, 20, 40, 60, 80, 100, 120, 140, 160, 180}
+        Dim HVTempF() As Double = {-80, -60, -40, -20, 0, 20, 40, 60, 80, 100, 120, 140, 160, 180}
         Dim HVTempC() As Double = {-62, -51, -40, -29, -18, -7, 4, 16, 27, 38, 49, 60, 71, 82}
-        Dim HEVTempVac() As Double = {-22, 0, 15, 35, 55, 75, 95, 115, 135, 155, 175, 195, 215, 235, 255, 275, 295, 315, 335, 356}
+        Dim HEVTempF() As Double = {-22, 0, 15, 35, 55, 75, 95, 115, 135, 155, 175, 195, 215, 235, 255, 275, 295, 315, 335, 356}
         Dim HEVTempC() As Double = {-30, -18, -9, 2, 13, 24, 35, 46, 57, 68, 79, 91, 102, 113, 124, 135, 146, 157, 168, 180}
 
-        Dim Lohms As Double
+        Dim Visc As Double
 
         'set the toprow default positions for text output
         textX = 100
@@ -112,13 +112,13 @@ Partial Public Class Form1
         ' LLTemp tables, including -1 when nothing is selected.
         Select Case lidx
             Case 13
-                For i = 0 To METempVac.Length - 1
-                    ' tC is not computed in this branch, because the specific gravity column comes
+                For i = 0 To METempF.Length - 1
+                    ' SG is not computed in this branch, because the specific gravity column comes
                     ' straight from METempCSG.
-                    Lohms = LLViscCalc(lidx, METempVac(i), SGM, SGB, VISCM, VISCB)
+                    Visc = LLViscCalc(lidx, METempF(i), SGM, SGB, VISCM, VISCB)
                     textX = 100
                     textY += lineSpace
-                    textOut = Str(METempVac(i))
+                    textOut = Str(METempF(i))
                     ev.Graphics.DrawString(textOut, New System.Drawing.Font("Arial", 12, FontStyle.Regular), System.Drawing.Brushes.Black, textX, textY)
                     textX = 200
                     textOut = Str(METempC(i))
@@ -129,69 +129,69 @@ Partial Public Class Form1
                     textX = 400
                     ' The viscosity column goes through myLohmRnd, so it shows about three
                     ' significant figures rather than the raw value.
-                    textOut = Str(myLohmRnd(Lohms))
+                    textOut = Str(myLohmRnd(Visc))
                     ev.Graphics.DrawString(textOut, New System.Drawing.Font("Arial", 12, FontStyle.Regular), System.Drawing.Brushes.Black, textX, textY)
                 Next
 
             Case 14
-                For i = 0 To HVTempVac.Length - 1
-                    ' tC holds the value printed under Spec Grav for this row.
-                    tC = LLSGCalc(lidx, HVTempVac(i), SGM, SGB)
-                    Lohms = LLViscCalc(lidx, HVTempVac(i), SGM, SGB, VISCM, VISCB)
+                For i = 0 To HVTempF.Length - 1
+                    ' SG holds the value printed under Spec Grav for this row.
+                    SG = LLSGCalc(lidx, HVTempF(i), SGM, SGB)
+                    Visc = LLViscCalc(lidx, HVTempF(i), SGM, SGB, VISCM, VISCB)
                     textX = 100
                     textY += lineSpace
-                    textOut = Str(HVTempVac(i))
+                    textOut = Str(HVTempF(i))
                     ev.Graphics.DrawString(textOut, New System.Drawing.Font("Arial", 12, FontStyle.Regular), System.Drawing.Brushes.Black, textX, textY)
                     textX = 200
                     textOut = Str(HVTempC(i))
                     ev.Graphics.DrawString(textOut, New System.Drawing.Font("Arial", 12, FontStyle.Regular), System.Drawing.Brushes.Black, textX, textY)
                     textX = 300
-                    textOut = Str(myLohmRnd(tC))
+                    textOut = Str(myLohmRnd(SG))
                     ev.Graphics.DrawString(textOut, New System.Drawing.Font("Arial", 12, FontStyle.Regular), System.Drawing.Brushes.Black, textX, textY)
                     textX = 400
-                    textOut = Str(myLohmRnd(Lohms))
+                    textOut = Str(myLohmRnd(Visc))
                     ev.Graphics.DrawString(textOut, New System.Drawing.Font("Arial", 12, FontStyle.Regular), System.Drawing.Brushes.Black, textX, textY)
                 Next
 
             Case 15
-                For i = 0 To HEVTempVac.Length - 1
-                    tC = LLSGCalc(lidx, HEVTempVac(i), SGM, SGB)
-                    Lohms = LLViscCalc(lidx, HEVTempVac(i), SGM, SGB, VISCM, VISCB)
+                For i = 0 To HEVTempF.Length - 1
+                    SG = LLSGCalc(lidx, HEVTempF(i), SGM, SGB)
+                    Visc = LLViscCalc(lidx, HEVTempF(i), SGM, SGB, VISCM, VISCB)
                     textX = 100
                     textY += lineSpace
-                    textOut = Str(HEVTempVac(i))
+                    textOut = Str(HEVTempF(i))
                     ev.Graphics.DrawString(textOut, New System.Drawing.Font("Arial", 12, FontStyle.Regular), System.Drawing.Brushes.Black, textX, textY)
                     textX = 200
                     textOut = Str(HEVTempC(i))
                     ev.Graphics.DrawString(textOut, New System.Drawing.Font("Arial", 12, FontStyle.Regular), System.Drawing.Brushes.Black, textX, textY)
                     textX = 300
-                    textOut = Str(myLohmRnd(tC))
+                    textOut = Str(myLohmRnd(SG))
                     ev.Graphics.DrawString(textOut, New System.Drawing.Font("Arial", 12, FontStyle.Regular), System.Drawing.Brushes.Black, textX, textY)
                     textX = 400
-                    textOut = Str(myLohmRnd(Lohms))
+                    textOut = Str(myLohmRnd(Visc))
                     ev.Graphics.DrawString(textOut, New System.Drawing.Font("Arial", 12, FontStyle.Regular), System.Drawing.Brushes.Black, textX, textY)
                 Next
 
             Case Else
-                For i = 0 To LLTempVac.Length - 1
-                    tC = LLSGCalc(lidx, LLTempVac(i), SGM, SGB)
-                    Lohms = LLViscCalc(lidx, LLTempVac(i), SGM, SGB, VISCM, VISCB)
+                For i = 0 To LLTempF.Length - 1
+                    SG = LLSGCalc(lidx, LLTempF(i), SGM, SGB)
+                    Visc = LLViscCalc(lidx, LLTempF(i), SGM, SGB, VISCM, VISCB)
                     textX = 100
                     ' Rows step down by lineSpace with no page break, and HasMorePages is never
                     ' set, so the whole table must fit on one page. With the 24-row table the last
                     ' row sits at y=740 and the footer ends at 795, in the default hundredths of
                     ' an inch.
                     textY += lineSpace
-                    textOut = Str(LLTempVac(i))
+                    textOut = Str(LLTempF(i))
                     ev.Graphics.DrawString(textOut, New System.Drawing.Font("Arial", 12, FontStyle.Regular), System.Drawing.Brushes.Black, textX, textY)
                     textX = 200
                     textOut = Str(LLTempC(i))
                     ev.Graphics.DrawString(textOut, New System.Drawing.Font("Arial", 12, FontStyle.Regular), System.Drawing.Brushes.Black, textX, textY)
                     textX = 300
-                    textOut = Str(myLohmRnd(tC))
+                    textOut = Str(myLohmRnd(SG))
                     ev.Graphics.DrawString(textOut, New System.Drawing.Font("Arial", 12, FontStyle.Regular), System.Drawing.Brushes.Black, textX, textY)
                     textX = 400
-                    textOut = Str(myLohmRnd(Lohms))
+                    textOut = Str(myLohmRnd(Visc))
                     ev.Graphics.DrawString(textOut, New System.Drawing.Font("Arial", 12, FontStyle.Regular), System.Drawing.Brushes.Black, textX, textY)
                 Next
         End Select
@@ -364,8 +364,8 @@ Partial Public Class Form1
         Dim textY As Integer, textX As Integer
         Dim textOut As String
         Dim calcType As String
-        Dim dimUnits As String
-        Dim lohmUnits As String
+        Dim inputUnits As String
+        Dim outputUnits As String
 
 
         'set the toprow default positions for text output
@@ -381,12 +381,12 @@ Partial Public Class Form1
         If hsLohmsRB.Checked Then
             'means we are to calc lohms
             calcType = "Lohms"
-            dimUnits = hsInputUnits.Text
-            lohmUnits = ""
+            inputUnits = hsInputUnits.Text
+            outputUnits = ""
         Else
             calcType = "Hole Size"
-            dimUnits = ""
-            lohmUnits = hsOutputUnits.Text
+            inputUnits = ""
+            outputUnits = hsOutputUnits.Text
         End If
 
         textOut = "Contoso Fluidics Lohm Calculator"
@@ -404,7 +404,7 @@ Partial Public Class Form1
         ev.Graphics.DrawString(textOut, New System.Drawing.Font("Arial", 12, FontStyle.Regular), System.Drawing.Brushes.Black, textX, textY)
 
         textX = 350
-        textOut = hsInputBox.Text & "  " & dimUnits
+        textOut = hsInputBox.Text & "  " & inputUnits
         ev.Graphics.DrawString(textOut, New System.Drawing.Font("Arial", 12, FontStyle.Regular), System.Drawing.Brushes.Black, textX, textY)
 
         textX = 100
@@ -413,7 +413,7 @@ Partial Public Class Form1
         ev.Graphics.DrawString(textOut, New System.Drawing.Font("Arial", 12, FontStyle.Regular), System.Drawing.Brushes.Black, textX, textY)
 
         textX = 350
-        textOut = hsOutputBox.Text & "  " & lohmUnits
+        textOut = hsOutputBox.Text & "  " & outputUnits
         ev.Graphics.DrawString(textOut, New System.Drawing.Font("Arial", 12, FontStyle.Regular), System.Drawing.Brushes.Black, textX, textY)
 
 
