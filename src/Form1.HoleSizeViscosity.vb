@@ -3,12 +3,6 @@ Imports VB = Microsoft.VisualBasic
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-#Region "Global Variables"
-#End Region
-
-#Region "Controls"
-#End Region
-
 #Region "Hole Size and Lohms"
 
     Private Sub hsHoleSizeRB_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hsHoleSizeRB.CheckedChanged
@@ -17,8 +11,8 @@ Partial Public Class Form1
         If hsHoleSizeRB.Checked = True Then
             hsInputName.Text = "Lohms"
             hsOutputName.Text = "Hole Size"
-            hsInputUnits.Visible() = False
-            hsOutputUnits.Visible() = True
+            hsInputUnits.Visible = False
+            hsOutputUnits.Visible = True
         End If
         ' This runs on both check and uncheck, so any switch of mode clears the old answer.
         hsOutputBox.Text = ""
@@ -69,7 +63,7 @@ Partial Public Class Form1
         If isVeryLarge(myLohmRnd(CalcValue)) = True Then
             MsgBox("The answer is very large.  Please try using different units.")
         Else
-            hsOutputBox.Text = (myLohmRnd(CalcValue))
+            hsOutputBox.Text = myLohmRnd(CalcValue)
         End If
     End Sub
 
@@ -81,14 +75,14 @@ Partial Public Class Form1
     ''' to the calculators.
     ''' </summary>
     Private Sub viscCalcPB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles viscCalcPB.Click
-        Dim SGTVBool As Boolean
+        Dim inputError As Boolean
         Dim ivisccalc As Integer
-        Dim lastentrypos As Integer
-        Dim mRise, yvar, bIntercept As Double
+        Dim TempInUnits As Integer
+        Dim mRise, ViscMM2S, bIntercept As Double
         Dim x, xvar As Integer
-        Dim SG, warning As Double
+        Dim SG As Double
         Dim warningstring, SGTVString As String
-        Dim xvar1 As Double
+        Dim TempInF As Double
 
         Dim SGTempf() As Double = New Double() {-65, -45, -25, -5, 15, 35, 55, 75, 95, 115, 135, 155, 175, 195, 215, 235, 255, 275, 295, 315, 335, 355, 375, 400}
         Dim SGTempc() As Double = New Double() {-54, -43, -32, -21, -9, 2, 13, 24, 35, 46, 57, 68, 79, 91, 102, 113, 124, 135, 146, 157, 168, 179, 191, 204}
@@ -97,45 +91,43 @@ Partial Public Class Form1
         ' For liquid index 13 these values are printed as specific gravity directly, without
         ' LLSGCalc.
         Dim ODVvalues() As Double = New Double() {1, 1, 0.999, 0.996, 0.993, 0.989, 0.983, 0.977, 0.97, 0.963, 0.958}
-        Dim SOL50SIUS() As Double = New Double() {-80, -60, -40, -20, 0, 20, 40, 60, 80, 100, 120, 140, 160, 180}
-        Dim SOL50SIMetric() As Double = New Double() {-62, -51, -40, -29, -18, -7, 4, 16, 27, 38, 49, 60, 71, 82}
-        ' These names stand as they are: TLOHMSICmetric fills the Temp (F) column and feeds the
-        ' calculations, while TLOHMSICUS fills the Temp (C) column.
-        Dim TLOHMSICmetric() As Double = New Double() {-22, 0, 15, 35, 55, 75, 95, 115, 135, 155, 175, 195, 215, 235, 255, 275, 295, 315, 335, 356}
-        Dim TLOHMSICUS() As Double = New Double() {-30, -18, -9, 2, 13, 24, 35, 46, 57, 68, 79, 91, 102, 113, 124, 135, 146, 157, 168, 180}
+        Dim HVTempf() As Double = New Double() {-80, -60, -40, -20, 0, 20, 40, 60, 80, 100, 120, 140, 160, 180}
+        Dim HVTempc() As Double = New Double() {-62, -51, -40, -29, -18, -7, 4, 16, 27, 38, 49, 60, 71, 82}
+        Dim HEVTempf() As Double = New Double() {-22, 0, 15, 35, 55, 75, 95, 115, 135, 155, 175, 195, 215, 235, 255, 275, 295, 315, 335, 356}
+        Dim HEVTempc() As Double = New Double() {-30, -18, -9, 2, 13, 24, 35, 46, 57, 68, 79, 91, 102, 113, 124, 135, 146, 157, 168, 180}
 
-        SGTVBool = False
+        inputError = False
         ' This is called with the selected index, which may be -1, before the fields and limits
         ' are read below.
         LLFluidProp(viscCalcLiqBox.SelectedIndex)
         ivisccalc = viscCalcLiqBox.SelectedIndex
         If Not IsNumeric(viscCalcTempText.Text) Then
             MsgBox("Please enter a temperature.")
-            SGTVBool = True
+            inputError = True
         End If
-        If (SGTVBool = True) Then
+        If (inputError = True) Then
             Exit Sub
         End If
 
         'Okay, the temperature units are taken into account and converted into Fahrenheit
         '******************** LiqTUL and LiqTLL are in FAHRENHEIT *****************
-        lastentrypos = viscCalcTempBox.SelectedIndex
+        TempInUnits = viscCalcTempBox.SelectedIndex
 
         ' From here on the temperature is compared and used in Fahrenheit.
-        xvar1 = LLTempConvert(lastentrypos, viscCalcTempText.Text)
+        TempInF = LLTempConvert(TempInUnits, viscCalcTempText.Text)
 
         ' The comparisons are strict, so a temperature exactly at either limit is accepted.
-        If xvar1 < LiqTLL Then
+        If TempInF < LiqTLL Then
             warningstring = "Warning! Temperature may not be less than " & Str(LiqTLL) & " deg F."
             MsgBox(warningstring)
-            SGTVBool = True
+            inputError = True
         End If
-        If xvar1 > LiqTUL Then
+        If TempInF > LiqTUL Then
             warningstring = "Warning! Temperature may not be greater than " & Str(LiqTUL) & " deg F."
             MsgBox(warningstring)
-            SGTVBool = True
+            inputError = True
         End If
-        If (SGTVBool = True) Then
+        If (inputError = True) Then
             Exit Sub
         End If
 
@@ -150,36 +142,35 @@ Partial Public Class Form1
         If viscCalcLiqBox.SelectedIndex = 13 Then
 
             For x = 0 To (ODVTempf.Length - 1)
-                yvar = LLViscCalc(ivisccalc, ODVTempf(x), SGM, SGB, VISCM, VISCB)
-                SGTVString = SGTVString & "      " & Str(ODVTempf(x)) & vbTab & "     " & Str(ODVTempc(x)) & vbTab & "     " & ODVvalues(x).ToString & "    " & vbTab & "        " & Str(myLohmRnd(yvar)) & vbCrLf
+                ViscMM2S = LLViscCalc(ivisccalc, ODVTempf(x), SGM, SGB, VISCM, VISCB)
+                SGTVString = SGTVString & "      " & Str(ODVTempf(x)) & vbTab & "     " & Str(ODVTempc(x)) & vbTab & "     " & ODVvalues(x).ToString & "    " & vbTab & "        " & Str(myLohmRnd(ViscMM2S)) & vbCrLf
             Next
         ElseIf viscCalcLiqBox.SelectedIndex = 14 Then
 
-            For x = 0 To (SOL50SIUS.Length - 1)
-                SG = LLSGCalc(ivisccalc, SOL50SIUS(x), SGM, SGB)
-                yvar = LLViscCalc(ivisccalc, SOL50SIUS(x), SGM, SGB, VISCM, VISCB)
-                SGTVString = SGTVString & "      " & Str(SOL50SIUS(x)) & vbTab & "     " & Str(SOL50SIMetric(x)) & vbTab & "     " & Str(myLohmRnd(SG)) & "    " & vbTab & "        " & Str(myLohmRnd(yvar)) & vbCrLf
+            For x = 0 To (HVTempf.Length - 1)
+                SG = LLSGCalc(ivisccalc, HVTempf(x), SGM, SGB)
+                ViscMM2S = LLViscCalc(ivisccalc, HVTempf(x), SGM, SGB, VISCM, VISCB)
+                SGTVString = SGTVString & "      " & Str(HVTempf(x)) & vbTab & "     " & Str(HVTempc(x)) & vbTab & "     " & Str(myLohmRnd(SG)) & "    " & vbTab & "        " & Str(myLohmRnd(ViscMM2S)) & vbCrLf
             Next
         ElseIf viscCalcLiqBox.SelectedIndex = 15 Then
 
-            For x = 0 To (TLOHMSICmetric.Length - 1)
-                SG = LLSGCalc(ivisccalc, TLOHMSICmetric(x), SGM, SGB)
-                yvar = LLViscCalc(ivisccalc, TLOHMSICmetric(x), SGM, SGB, VISCM, VISCB)
-                SGTVString = SGTVString & "      " & Str(TLOHMSICmetric(x)) & vbTab & "     " & Str(TLOHMSICUS(x)) & vbTab & "     " & Str(myLohmRnd(SG)) & "    " & vbTab & "        " & Str(myLohmRnd(yvar)) & vbCrLf
+            For x = 0 To (HEVTempf.Length - 1)
+                SG = LLSGCalc(ivisccalc, HEVTempf(x), SGM, SGB)
+                ViscMM2S = LLViscCalc(ivisccalc, HEVTempf(x), SGM, SGB, VISCM, VISCB)
+                SGTVString = SGTVString & "      " & Str(HEVTempf(x)) & vbTab & "     " & Str(HEVTempc(x)) & vbTab & "     " & Str(myLohmRnd(SG)) & "    " & vbTab & "        " & Str(myLohmRnd(ViscMM2S)) & vbCrLf
             Next
         Else
             For x = 0 To (SGTempf.Length - 1)
-                warning = SGM
                 SG = LLSGCalc(ivisccalc, SGTempf(x), SGM, SGB)
-                yvar = LLViscCalc(ivisccalc, SGTempf(x), SGM, SGB, VISCM, VISCB)
-                SGTVString = SGTVString & "      " & SGTempf(x) & vbTab & "     " & Str(SGTempc(x)) & vbTab & "     " & Str(myLohmRnd(SG)) & "    " & vbTab & "        " & Str(myLohmRnd(yvar)) & vbCrLf
+                ViscMM2S = LLViscCalc(ivisccalc, SGTempf(x), SGM, SGB, VISCM, VISCB)
+                SGTVString = SGTVString & "      " & SGTempf(x) & vbTab & "     " & Str(SGTempc(x)) & vbTab & "     " & Str(myLohmRnd(SG)) & "    " & vbTab & "        " & Str(myLohmRnd(ViscMM2S)) & vbCrLf
             Next
         End If
 
         viscCalcOutput.Text = SGTVString
         ' The single-point results use the entered temperature, not a table row.
-        SG = LLSGCalc(ivisccalc, xvar1, SGM, SGB)
-        yvar = LLViscCalc(ivisccalc, xvar1, SGM, SGB, VISCM, VISCB)
+        SG = LLSGCalc(ivisccalc, TempInF, SGM, SGB)
+        ViscMM2S = LLViscCalc(ivisccalc, TempInF, SGM, SGB, VISCM, VISCB)
 
         'For the tabulated specific gravity values, interpolate where the temperature
         'lies between two points
@@ -190,15 +181,15 @@ Partial Public Class Form1
             ' Example: at 50 F the slope is -0.001 / 20 = -0.00005, so SG = 1 - 0.00005 * 10 =
             ' 0.9995.
             For xvar = 0 To (ODVTempf.Length - 2)
-                If (xvar1 > ODVTempf(xvar) And xvar1 <= ODVTempf(xvar + 1)) Then
+                If (TempInF > ODVTempf(xvar) And TempInF <= ODVTempf(xvar + 1)) Then
                     mRise = (ODVvalues(xvar + 1) - ODVvalues(xvar)) / (ODVTempf(xvar + 1) - ODVTempf(xvar))
                     bIntercept = ODVvalues(xvar) - mRise * ODVTempf(xvar)
-                    SG = mRise * xvar1 + bIntercept
+                    SG = mRise * TempInF + bIntercept
                 End If
             Next
         End If
         viscCalcSG.Text = Str(myLohmRnd(SG))
-        viscCalcVisc.Text = Str(myLohmRnd(yvar))
+        viscCalcVisc.Text = Str(myLohmRnd(ViscMM2S))
 
     End Sub
 
