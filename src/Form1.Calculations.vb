@@ -786,7 +786,7 @@ Partial Public Class Form1 'Liq and Gas Lohms
 
         Try
             'When the pressure drop is less than the critical pressure drop we use the subsonic equation.
-            Dim PresDrpCrit As Double = CType(UpPres / DownPres, Double)
+            Dim PresDrpCrit As Double = UpPres / DownPres
             If PresDrpCrit >= 1.9 Then
                 IsSonic = True
                 lbGLSon.Text = "Using sonic equation"
@@ -851,10 +851,10 @@ Partial Public Class Form1 'Liq and Gas Lohms
             MsgBox("Error calculating sonic equation.  Check all numbers and try again.")
             ' Converting to Decimal throws OverflowException for NaN, infinity or values beyond
             ' Decimal's range; that lands here and the result is 0.
-            GLfunctmp = CType("0", Decimal)
+            GLfunctmp = 0
         End Try
 
-        Return CType(GLfunctmp, Double)
+        Return GLfunctmp
     End Function
 
     Public Sub GLCalculate()

@@ -336,8 +336,8 @@ Partial Public Class Form1
     Private Sub cbLLPU_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbLLPU.SelectedIndexChanged
         tbLLOut1.Text = ""
 
-        LLPresText = cbLLPU.SelectedItem()
-        LLFlowText = cbLLFU.SelectedItem()
+        LLPresText = cbLLPU.SelectedItem
+        LLFlowText = cbLLFU.SelectedItem
 
         LLUnits()
 
@@ -346,8 +346,8 @@ Partial Public Class Form1
     Private Sub cbLLFU_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbLLFU.SelectedIndexChanged
         tbLLOut1.Text = ""
 
-        LLPresText = cbLLPU.SelectedItem()
-        LLFlowText = cbLLFU.SelectedItem()
+        LLPresText = cbLLPU.SelectedItem
+        LLFlowText = cbLLFU.SelectedItem
 
         LLUnits()
 
@@ -367,8 +367,8 @@ Partial Public Class Form1
         ' This handler also runs for the button losing the check, so LLUnits is called several
         ' times per switch. The texts are reread here so the final call labels from the current
         ' combo items.
-        LLPresText = cbLLPU.SelectedItem()
-        LLFlowText = cbLLFU.SelectedItem()
+        LLPresText = cbLLPU.SelectedItem
+        LLFlowText = cbLLFU.SelectedItem
         LLUnits()
     End Sub
 
@@ -379,8 +379,8 @@ Partial Public Class Form1
             LLUnits()
         End If
 
-        LLPresText = cbLLPU.SelectedItem()
-        LLFlowText = cbLLFU.SelectedItem()
+        LLPresText = cbLLPU.SelectedItem
+        LLFlowText = cbLLFU.SelectedItem
         LLUnits()
     End Sub
 
@@ -391,8 +391,8 @@ Partial Public Class Form1
             LLUnits()
         End If
 
-        LLPresText = cbLLPU.SelectedItem()
-        LLFlowText = cbLLFU.SelectedItem()
+        LLPresText = cbLLPU.SelectedItem
+        LLFlowText = cbLLFU.SelectedItem
         LLUnits()
     End Sub
 
@@ -404,15 +404,13 @@ Partial Public Class Form1
 
     Private Sub pbLLCalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbLLCalc.Click
 
-        Dim response As MsgBoxResult
+        Dim response As DialogResult
 
         If Not DiscAcc Then
             response = MessageBox.Show("Always verify flow calculations by experiment. The Solravio Company expects the users of this calculator to be responsible for proper design and fabrication of their systems.", "Disclaimer", MessageBoxButtons.OKCancel)
 
-            ' MessageBox.Show returns a DialogResult. Comparing it with MsgBoxResult works because
-            ' Ok and Cancel have the same values, 1 and 2, in both enumerations.
-            If response = MsgBoxResult.Ok Then DiscAcc = True
-            If response = MsgBoxResult.Cancel Then
+            If response = DialogResult.OK Then DiscAcc = True
+            If response = DialogResult.Cancel Then
                 Me.Close()
                 Exit Sub
             End If
@@ -461,8 +459,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub cbGLPU_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbGLPU.SelectedIndexChanged
-        GLPresText = cbGLPU.SelectedItem()
-        GLFlowText = cbGLFU.SelectedItem()
+        GLPresText = cbGLPU.SelectedItem
+        GLFlowText = cbGLFU.SelectedItem
 
         GLUnits()
         GLKEvaluation()
@@ -483,7 +481,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub cbGLFU_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbGLFU.SelectedIndexChanged
-        GLFlowText = cbGLFU.SelectedItem()
+        GLFlowText = cbGLFU.SelectedItem
         GLKEvaluation()
 
         GLUnits()
@@ -556,13 +554,13 @@ Partial Public Class Form1
     End Sub
 
     Private Sub pbGLCAL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbGLCAL.Click
-        Dim response As MsgBoxResult
+        Dim response As DialogResult
 
         If Not DiscAcc Then
             response = MessageBox.Show("Always verify flow calculations by experiment. The Solravio Company expects the users of this calculator to be responsible for proper design and fabrication of their systems.", "Disclaimer", MessageBoxButtons.OKCancel)
 
-            If response = MsgBoxResult.Ok Then DiscAcc = True
-            If response = MsgBoxResult.Cancel Then
+            If response = DialogResult.OK Then DiscAcc = True
+            If response = DialogResult.Cancel Then
                 Me.Close()
                 Exit Sub
             End If
@@ -595,8 +593,8 @@ Partial Public Class Form1
         cbGLTUnit.SelectedIndex = 0
 
         ' Read only after all gas combos are set, so both texts hold the chosen items.
-        GLPresText = cbGLPU.SelectedItem()
-        GLFlowText = cbGLFU.SelectedItem()
+        GLPresText = cbGLPU.SelectedItem
+        GLFlowText = cbGLFU.SelectedItem
 
         UsePSIG = False
         LLGrav = False
