@@ -14,22 +14,22 @@ Partial Public Class Form1 'Liq and Gas Lohms
         Dim FlowOut As Double
 
         Select Case cbLLFU.SelectedIndex 'Verify which set of fluid units are being used
-            Case 0 'm3/hr
+            Case 0 'GPM
                 FlowOut = 1
                 LLGrav = False
-            Case 1 'US gal/min
+            Case 1 'L/min
                 FlowOut = 0.2641721
                 LLGrav = False
-            Case 2 'US thousand gallons/min
+            Case 2 'ml/min
                 FlowOut = 0.0002641721
                 LLGrav = False
-            Case 3 'Imperial gal/min
+            Case 3 'in^3/min
                 FlowOut = 0.004329
                 LLGrav = False
-            Case 4 '%Grav m3/hr
+            Case 4 '%Grav PPH
                 FlowOut = 1
                 LLGrav = True
-            Case 5 '%Grav US gals/min
+            Case 5 '%Grav gm/min
                 FlowOut = 0.1321003963
                 LLGrav = True
         End Select
@@ -76,11 +76,11 @@ Partial Public Class Form1 'Liq and Gas Lohms
         Select Case cbLLPU.SelectedIndex
             Case 0 'psi
                 pOut = 1
-            Case 1 'kg/cm2
+            Case 1 'bar
                 pOut = 14.50377
-            Case 2 'bar
+            Case 2 'kPa
                 pOut = 0.1450377
-            Case 3 'MK64
+            Case 3 'kg/sq.cm
                 pOut = 14.22334
             Case 4 'mmHg
                 pOut = 0.01933678

@@ -31,7 +31,7 @@ Partial Public Class Form1
         Select Case cbGLGasSel.SelectedIndex
 
             Case 0
-                GLVolRatio = 271.0  'Hydrogen(H2)
+                GLVolRatio = 271.0  'Air
                 GLGraRatio = 43.8
                 CritT = -221
                 CritP = 546
@@ -39,7 +39,7 @@ Partial Public Class Form1
                 GasTUL = 400.0
 
             Case 1
-                GLVolRatio = 1030.0     'Helium(He)
+                GLVolRatio = 1030.0     'Hydrogen
                 GLGraRatio = 11.6
                 CritT = -400
                 CritP = 188
@@ -47,7 +47,7 @@ Partial Public Class Form1
                 GasTUL = 400.0
 
             Case 2
-                GLVolRatio = 771.0      'Neon(Ne)
+                GLVolRatio = 771.0      'Helium
                 GLGraRatio = 17.3
                 CritT = -450
                 CritP = 33
@@ -55,7 +55,7 @@ Partial Public Class Form1
                 GasTUL = 400.0
 
             Case 3
-                GLVolRatio = 343.0      'Argon(Ar)
+                GLVolRatio = 343.0      'Neon
                 GLGraRatio = 38.7
                 CritT = -380
                 CritP = 389
@@ -63,7 +63,7 @@ Partial Public Class Form1
                 GasTUL = 400.0
 
             Case 4
-                GLVolRatio = 319.0      'Methane(CH4)
+                GLVolRatio = 319.0      'Natural Gas
                 GLGraRatio = 34.8
                 CritT = -80
                 CritP = 670
@@ -71,7 +71,7 @@ Partial Public Class Form1
                 GasTUL = 400.0
 
             Case 5
-                GLVolRatio = 276.0      'Ethane(C2H6)
+                GLVolRatio = 276.0      'Nitrogen
                 GLGraRatio = 43.2
                 CritT = -232
                 CritP = 492
@@ -79,7 +79,7 @@ Partial Public Class Form1
                 GasTUL = 400.0
 
             Case 6
-                GLVolRatio = 274.0      'Propane(C3H8)
+                GLVolRatio = 274.0      'Carbon Monoxide
                 GLGraRatio = 43.0
                 CritT = -218
                 CritP = 514
@@ -87,7 +87,7 @@ Partial Public Class Form1
                 GasTUL = 400.0
 
             Case 7
-                GLVolRatio = 251.0     'Ammonia (NH3)
+                GLVolRatio = 251.0     'Ethane
                 GLGraRatio = 42.2
                 CritT = 90
                 CritP = 717
@@ -95,7 +95,7 @@ Partial Public Class Form1
                 GasTUL = 400.0
 
             Case 8
-                GLVolRatio = 257.0      'Nitrogen(N2)
+                GLVolRatio = 257.0      'Oxygen
                 GLGraRatio = 46.0
                 CritT = -182
                 CritP = 730
@@ -103,7 +103,7 @@ Partial Public Class Form1
                 GasTUL = 400.0
 
             Case 9
-                GLVolRatio = 245.0      'Air
+                GLVolRatio = 245.0      'Argon
                 GLGraRatio = 54.6
                 CritT = -187
                 CritP = 705
@@ -111,7 +111,7 @@ Partial Public Class Form1
                 GasTUL = 400.0
 
             Case 10
-                GLVolRatio = 213.0       'Natural Gas
+                GLVolRatio = 213.0       'Carbon Dioxide
                 GLGraRatio = 52.4
                 CritT = 88
                 CritP = 1072
@@ -119,7 +119,7 @@ Partial Public Class Form1
                 GasTUL = 400.0
 
             Case 11
-                GLVolRatio = 214.0     'Liquid Petroleum Gas
+                GLVolRatio = 214.0     'Nitrous Oxide
                 GLGraRatio = 52.7
                 CritT = 98
                 CritP = 1053
@@ -127,7 +127,7 @@ Partial Public Class Form1
                 GasTUL = 400.0
 
             Case 12
-                GLVolRatio = 176.0     'Steam
+                GLVolRatio = 176.0     'Sulphur Dioxide
                 GLGraRatio = 63.0
                 CritT = 315
                 CritP = 1141
@@ -135,7 +135,7 @@ Partial Public Class Form1
                 GasTUL = 400.0
 
             Case 13
-                GLVolRatio = 123.0     'Freon 115
+                GLVolRatio = 123.0     'Freon-12
                 GLGraRatio = 83.2
                 CritT = 233
                 CritP = 580
@@ -186,42 +186,42 @@ Partial Public Class Form1
 
             ' KConst scales the per-psi constant to the chosen flow unit. Cstring sets the
             ' decimals of the critical pressure display.
-            Case 0 'SCFM
+            Case 0 'SLPM
                 KConst = 1.0
                 GLGrav = False
                 Cstring = "#####.#"
 
-            Case 1 ' SCMM
+            Case 1 'SCFM
                 KConst = 0.03531467
                 GLGrav = False
                 Cstring = "#####.##"
 
-            Case 2 'GPS
+            Case 2 'in^3/min
                 KConst = 61.02374976
                 GLGrav = False
                 Cstring = "#####"
 
-            Case 3
+            Case 3 'mL/min
                 KConst = 1000.0
                 GLGrav = False
                 Cstring = "#####"
 
-            Case 4 'SLPM
+            Case 4 'PPH
                 KConst = 1
                 Cstring = "#####.#"
                 GLGrav = True
 
-            Case 5 'LPS
+            Case 5 'lbm/s
                 KConst = 0.0002777777777777778
                 GLGrav = True
                 Cstring = "#.#####"
 
-            Case 6 'LPM
+            Case 6 'kg/min
                 KConst = 0.007559873333333333
                 GLGrav = True
                 Cstring = "0.####"
 
-            Case 7 'LPH
+            Case 7 'gm/min
                 KConst = 7.559873333333333
                 GLGrav = True
                 Cstring = "0.####"
@@ -234,7 +234,7 @@ Partial Public Class Form1
         End Select
 
         ' GLGrav selects the gravimetric ratio for flow indices 4 to 7 and the volumetric ratio
-        ' otherwise. Example: Nitrogen, pressure index 2, flow index 0 gives 1.0 * (1 /
+        ' otherwise. Example: Oxygen, pressure index 2, flow index 0 gives 1.0 * (1 /
         ' 0.06894757) * 257 ≈ 3727.5.
         If Not (GLGrav) Then
             GLKConst = KConst * (1.0 / PressConv) * GLVolRatio
@@ -247,7 +247,7 @@ Partial Public Class Form1
         ' line above.
         tbGLK.Text = myLohmRnd(GLKConst)
         ' Critical pressure is stored in psi, multiplied by PressConv, and formatted with the flow
-        ' unit's Cstring. Example: Hydrogen with PressConv 6.894757 gives 546 * 6.894757 ≈ 3764.5,
+        ' unit's Cstring. Example: Air with PressConv 6.894757 gives 546 * 6.894757 ≈ 3764.5,
         ' shown as "3764.5" under "#####.#".
         tbGLPCrit.Text = Format((CritP * PressConv), Cstring)
         lbGLCTUnit.Text = cbGLTUnit.SelectedItem
@@ -262,7 +262,7 @@ Partial Public Class Form1
 
         If cbGLTUnit.SelectedIndex = 1 Then
             ' Index 1 is treated as Celsius, because CritT holds whole degrees Fahrenheit.
-            ' Example: Hydrogen gives (-221 - 32) * 5 / 9 ≈ -140.6, shown as "-141". Under "####"
+            ' Example: Air gives (-221 - 32) * 5 / 9 ≈ -140.6, shown as "-141". Under "####"
             ' a result of exactly zero prints as an empty string.
             tbGLTCrit.Text = Format(((CritT - 32) * (5.0 / 9.0)), "####")
         Else
